@@ -1,0 +1,70 @@
+Public Class Form1
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+
+        Dim die, perdi As Double
+        Dim umd, dd As Double
+        ' Parse throws on empty or non-numeric text.
+        die = Double.Parse(WheightUnder.Text)
+
+        perdi = Double.Parse(PerdioUnder.Text)
+        umd = Double.Parse(Wind.Text)
+
+        dd = Double.Parse(Distance.Text)
+
+
+        Dim wav As New Wave
+        wav.Swell(die, perdi, umd, dd)
+        WSwell.Text = wav.Hswell.ToString("f2")
+        PeriodSwell.Text = wav.Tswell.ToString("f2")
+        tarrive.Text = wav.Arrivet.ToString("f2")
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        WheightUnder.Text = ""
+        PerdioUnder.Text = ""
+        Wind.Text = ""
+        Distance.Text = ""
+        WSwell.Text = ""
+        PeriodSwell.Text = ""
+        tarrive.Text = ""
+    End Sub
+End Class
+
+Public Class Wave
+    Public Hswell, Tswell, Arrivet As Double
+    Public Sub Swell(H As Double, T As Double, U As Double, D As Double)
+        Dim x, cc1, cc2, g, Pi, y, tmp As Double
+
+        g = 9.81
+        Pi = Math.PI
+
+        cc1 = 0.4
+
+        cc2 = 2
+
+        ' Kilometres to metres.
+        D = D * 1000
+        x = g * H / 0.3 / (U * U)
+
+        ' Abs keeps the root real when x exceeds 1; x equal to 1 makes tmp infinite.
+        tmp = 1 / Math.Sqrt(Math.Abs(1 - x))
+
+        y = (tmp - 1) / 0.004
+
+        Hswell = y * y
+        Hswell = Hswell * U * U / g
+
+        Hswell = Math.Sqrt(cc1 * Hswell / (cc1 * Hswell + D)) * H
+
+        ' For positive D, Hswell stays below H, so T grows by a factor between 1 and √2.
+        Tswell = Math.Sqrt(cc2 + (1 - cc2) * Hswell / H) * T
+
+        ' Distance divided by the deep-water group speed g·T/(4π), giving seconds.
+        Arrivet = Pi * 4 * D / g / Tswell
+        Arrivet /= 3600
+
+    End Sub
+
+End Class
