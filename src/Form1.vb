@@ -4,13 +4,12 @@ Public Class Form1
 
         Dim die, perdi As Double
         Dim umd, dd As Double
-        ' Parse throws on empty or non-numeric text.
-        die = Double.Parse(WheightUnder.Text)
-
-        perdi = Double.Parse(PerdioUnder.Text)
-        umd = Double.Parse(Wind.Text)
-
-        dd = Double.Parse(Distance.Text)
+        ' Each input box must hold a number; else say so and compute nothing.
+        If Not (Double.TryParse(WheightUnder.Text, die) AndAlso Double.TryParse(PerdioUnder.Text, perdi) AndAlso
+                Double.TryParse(Wind.Text, umd) AndAlso Double.TryParse(Distance.Text, dd)) Then
+            MessageBox.Show("請在四個輸入欄填入數字")
+            Exit Sub
+        End If
 
 
         Dim wav As New Wave
@@ -48,8 +47,8 @@ Public Class Wave
         D = D * 1000
         x = g * H / 0.3 / (U * U)
 
-        ' Abs keeps the root real when x exceeds 1; x equal to 1 makes tmp infinite.
-        tmp = 1 / Math.Sqrt(Math.Abs(1 - x))
+        ' From x = 1 up no fetch gives H: the results come out NaN.
+        tmp = 1 / Math.Sqrt(1 - x)
 
         y = (tmp - 1) / 0.004
 

@@ -34,9 +34,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ComputeWithAnEmptyBoxThrows()
-        Using form = OpenForm("3", "8", "", "500")
-            Assert.Throws(Of FormatException)(Sub() Click(form, "Button1"))
+    Public Sub ComputeWithAnEmptyBoxSaysSoAndShowsNoResult()
+        Using form = OpenForm("3", "8", "", "500"), closer As New Timer With {.Interval = 300}
+            Dim shown As Form = Nothing
+            AddHandler closer.Tick, Sub()
+                                        shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot form)
+                                        shown?.Close()
+                                    End Sub
+            closer.Start()
+            Click(form, "Button1")
+            Assert.NotNull(shown)
+            Assert.All(Results, Sub(n) Assert.Equal("", form.Controls(n).Text))
         End Using
     End Sub
 End Class
