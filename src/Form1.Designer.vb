@@ -36,7 +36,7 @@ Partial Class Form1
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.PerdioUnder = New System.Windows.Forms.TextBox()
+        Me.PeriodUnder = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Distance = New System.Windows.Forms.TextBox()
         Me.Label10 = New System.Windows.Forms.Label()
@@ -182,14 +182,14 @@ Partial Class Form1
         Me.Label8.TabIndex = 13
         Me.Label8.Text = "風域下端週期(秒)T="
         '
-        'PerdioUnder
+        'PeriodUnder
         '
-        Me.PerdioUnder.BackColor = System.Drawing.SystemColors.Info
-        Me.PerdioUnder.Location = New System.Drawing.Point(172, 102)
-        Me.PerdioUnder.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.PerdioUnder.Name = "PerdioUnder"
-        Me.PerdioUnder.Size = New System.Drawing.Size(61, 23)
-        Me.PerdioUnder.TabIndex = 14
+        Me.PeriodUnder.BackColor = System.Drawing.SystemColors.Info
+        Me.PeriodUnder.Location = New System.Drawing.Point(172, 102)
+        Me.PeriodUnder.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
+        Me.PeriodUnder.Name = "PeriodUnder"
+        Me.PeriodUnder.Size = New System.Drawing.Size(61, 23)
+        Me.PeriodUnder.TabIndex = 14
         '
         'Label9
         '
@@ -237,7 +237,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Distance)
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.PerdioUnder)
+        Me.Controls.Add(Me.PeriodUnder)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
@@ -274,7 +274,7 @@ Partial Class Form1
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
     Friend WithEvents Label8 As Label
-    Friend WithEvents PerdioUnder As TextBox
+    Friend WithEvents PeriodUnder As TextBox
     Friend WithEvents Label9 As Label
     Friend WithEvents Distance As TextBox
     Friend WithEvents Label10 As Label

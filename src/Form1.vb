@@ -5,7 +5,7 @@ Public Class Form1
         Dim die, perdi As Double
         Dim umd, dd As Double
         ' Each input box must hold a number; else say so and compute nothing.
-        If Not (Double.TryParse(WheightUnder.Text, die) AndAlso Double.TryParse(PerdioUnder.Text, perdi) AndAlso
+        If Not (Double.TryParse(WheightUnder.Text, die) AndAlso Double.TryParse(PeriodUnder.Text, perdi) AndAlso
                 Double.TryParse(Wind.Text, umd) AndAlso Double.TryParse(Distance.Text, dd)) Then
             MessageBox.Show("請在四個輸入欄填入數字")
             Exit Sub
@@ -22,7 +22,7 @@ Public Class Form1
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         WheightUnder.Text = ""
-        PerdioUnder.Text = ""
+        PeriodUnder.Text = ""
         Wind.Text = ""
         Distance.Text = ""
         WSwell.Text = ""

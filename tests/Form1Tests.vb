@@ -1,5 +1,5 @@
 Public Class Form1Tests
-    Private ReadOnly Inputs As String() = {"WheightUnder", "PerdioUnder", "Wind", "Distance"}
+    Private ReadOnly Inputs As String() = {"WheightUnder", "PeriodUnder", "Wind", "Distance"}
     Private ReadOnly Results As String() = {"WSwell", "PeriodSwell", "tarrive"}
 
     ' Shown as the program shows it: a hidden form's buttons ignore PerformClick.
