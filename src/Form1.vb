@@ -2,18 +2,18 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
 
-        Dim die, perdi As Double
-        Dim umd, dd As Double
+        Dim H, T As Double
+        Dim U, D As Double
         ' Each input box must hold a number; else say so and compute nothing.
-        If Not (Double.TryParse(WheightUnder.Text, die) AndAlso Double.TryParse(PeriodUnder.Text, perdi) AndAlso
-                Double.TryParse(Wind.Text, umd) AndAlso Double.TryParse(Distance.Text, dd)) Then
+        If Not (Double.TryParse(WheightUnder.Text, H) AndAlso Double.TryParse(PeriodUnder.Text, T) AndAlso
+                Double.TryParse(Wind.Text, U) AndAlso Double.TryParse(Distance.Text, D)) Then
             MessageBox.Show("請在四個輸入欄填入數字")
             Exit Sub
         End If
 
 
         Dim wav As New Wave
-        wav.Swell(die, perdi, umd, dd)
+        wav.Swell(H, T, U, D)
         WSwell.Text = wav.Hswell.ToString("f2")
         PeriodSwell.Text = wav.Tswell.ToString("f2")
         tarrive.Text = wav.Arrivet.ToString("f2")
