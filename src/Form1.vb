@@ -34,10 +34,9 @@ End Class
 Public Class Wave
     Public Hswell, Tswell, Arrivet As Double
     Public Sub Swell(H As Double, T As Double, U As Double, D As Double)
-        Dim x, cc1, cc2, g, Pi, y, tmp As Double
+        Dim x, cc1, cc2, g, y As Double
 
         g = 9.81
-        Pi = Math.PI
 
         cc1 = 0.4
 
@@ -48,9 +47,7 @@ Public Class Wave
         x = g * H / 0.3 / (U * U)
 
         ' From x = 1 up no fetch gives H: the results come out NaN.
-        tmp = 1 / Math.Sqrt(1 - x)
-
-        y = (tmp - 1) / 0.004
+        y = (1 / Math.Sqrt(1 - x) - 1) / 0.004
 
         Hswell = y * y
         Hswell = Hswell * U * U / g
@@ -61,7 +58,7 @@ Public Class Wave
         Tswell = Math.Sqrt(cc2 + (1 - cc2) * Hswell / H) * T
 
         ' Distance divided by the deep-water group speed g·T/(4π), giving seconds.
-        Arrivet = Pi * 4 * D / g / Tswell
+        Arrivet = Math.PI * 4 * D / g / Tswell
         Arrivet /= 3600
 
     End Sub
