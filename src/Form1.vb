@@ -34,7 +34,7 @@ End Class
 Public Class Wave
     Public Hswell, Tswell, Arrivet As Double
     Public Sub Swell(H As Double, T As Double, U As Double, D As Double)
-        Dim x, cc1, cc2, g, y As Double
+        Dim x, cc1, cc2, g, y, fetch As Double
 
         g = 9.81
 
@@ -49,10 +49,10 @@ Public Class Wave
         ' From x = 1 up no fetch gives H: the results come out NaN.
         y = (1 / Math.Sqrt(1 - x) - 1) / 0.004
 
-        Hswell = y * y
-        Hswell = Hswell * U * U / g
+        fetch = y * y
+        fetch = fetch * U * U / g
 
-        Hswell = Math.Sqrt(cc1 * Hswell / (cc1 * Hswell + D)) * H
+        Hswell = Math.Sqrt(cc1 * fetch / (cc1 * fetch + D)) * H
 
         ' For positive D, Hswell stays below H, so T grows by a factor between 1 and √2.
         Tswell = Math.Sqrt(cc2 + (1 - cc2) * Hswell / H) * T
