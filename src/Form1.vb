@@ -16,7 +16,7 @@ Public Class Form1
         wav.Swell(H, T, U, D)
         WSwell.Text = wav.Hswell.ToString("f2")
         PeriodSwell.Text = wav.Tswell.ToString("f2")
-        tarrive.Text = wav.Arrivet.ToString("f2")
+        tarrive.Text = wav.Tarrive.ToString("f2")
 
     End Sub
 
@@ -32,7 +32,7 @@ Public Class Form1
 End Class
 
 Public Class Wave
-    Public Hswell, Tswell, Arrivet As Double
+    Public Hswell, Tswell, Tarrive As Double
     Public Sub Swell(H As Double, T As Double, U As Double, D As Double)
         Dim x, cc1, cc2, g, y, fetch As Double
 
@@ -58,8 +58,8 @@ Public Class Wave
         Tswell = Math.Sqrt(cc2 + (1 - cc2) * Hswell / H) * T
 
         ' Distance divided by the deep-water group speed g·T/(4π), giving seconds.
-        Arrivet = Math.PI * 4 * D / g / Tswell
-        Arrivet /= 3600
+        Tarrive = Math.PI * 4 * D / g / Tswell
+        Tarrive /= 3600
 
     End Sub
 
